@@ -117,7 +117,7 @@ Public Class Main
 
     Private Sub Button16_Click(sender As Object, e As EventArgs) Handles Button16.Click
         ' Val reads the leading number, so "8.1.0" gives 8.1 and Int makes it 8.
-        If Int(Val(runCmd.SC("adb shell getprop ro.build.version.release"))) > 11 Then
+        If Int(Val(runCmd.SC("adb shell getprop ro.build.version.release"))) >= 11 Then
             MsgBox("本功能不支持Android 11与之后的系统！", MsgBoxStyle.Critical, "warning")
             Exit Sub
         End If
@@ -227,7 +227,7 @@ Public Class Main
     End Sub
 
     Private Sub Button11_Click(sender As Object, e As EventArgs) Handles Button11.Click
-        ' Same version parse as the display-boundary check, with 10 as the threshold.
+        ' Same version parse as the display-boundary check; warns from Android 11 on.
         If Int(Val(runCmd.SC("adb shell getprop ro.build.version.release"))) > 10 Then
             MsgBox("检测到你的系统大于Android 10，部分功能无效属正常现象，无需反馈！", MsgBoxStyle.Exclamation, "警告")
         End If

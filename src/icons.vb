@@ -1,5 +1,5 @@
 Public Class icons
-    Private Sub CheckBox1_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub CheckBox1_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox1.CheckedChanged
         If CheckBox1.Checked = True And (runCmd.SC("adb shell getprop ro.product.brand").Contains("Redmi") Or runCmd.SC("adb shell getprop ro.product.brand").Contains("Xiaomi") Or runCmd.SC("adb shell getprop ro.product.brand").Contains("BlackShark")) Then
             MsgBox("MIUI不支持通过ADB显秒！", MsgBoxStyle.Critical, "warning")
             CheckBox1.Checked = False
