@@ -27,6 +27,7 @@ Partial Class config
         Me.clearO = New System.Windows.Forms.CheckBox()
         Me.clearI = New System.Windows.Forms.CheckBox()
         Me.pushPath = New System.Windows.Forms.GroupBox()
+        Me.pushFilePath = New System.Windows.Forms.TextBox()
         Me.Button15 = New System.Windows.Forms.Button()
         Me.pushPath.SuspendLayout()
         Me.SuspendLayout()

@@ -23,6 +23,7 @@ Partial Class fonta
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.xpixel = New System.Windows.Forms.GroupBox()
+        Me.xtext = New System.Windows.Forms.TextBox()
         Me.reso = New System.Windows.Forms.Label()
         Me.Button15 = New System.Windows.Forms.Button()
         Me.xpixel.SuspendLayout()

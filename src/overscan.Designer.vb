@@ -23,9 +23,13 @@ Partial Class overscan
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.lpixel = New System.Windows.Forms.GroupBox()
+        Me.ltext = New System.Windows.Forms.TextBox()
         Me.tpixel = New System.Windows.Forms.GroupBox()
+        Me.ttext = New System.Windows.Forms.TextBox()
         Me.rpixel = New System.Windows.Forms.GroupBox()
+        Me.rtext = New System.Windows.Forms.TextBox()
         Me.bpixel = New System.Windows.Forms.GroupBox()
+        Me.btext = New System.Windows.Forms.TextBox()
         Me.Button15 = New System.Windows.Forms.Button()
         Me.Button1 = New System.Windows.Forms.Button()
         Me.lpixel.SuspendLayout()
