@@ -119,12 +119,36 @@ Module Harness
     ''' Main_Load ends the whole process; returns the message boxes it showed, each answered OK.
     ''' </summary>
     Function StartChild(folder As String) As String
-        Dim info As New ProcessStartInfo("mono", """" & GetType(Harness).Assembly.Location & """") With {
+        Dim info As New ProcessStartInfo("mono", """" & Path.Combine(Application.StartupPath, "tests.exe") & """") With {
             .WorkingDirectory = folder, .UseShellExecute = False, .RedirectStandardOutput = True}
         Using child = Process.Start(info)
             Dim output = child.StandardOutput.ReadToEnd()
             Assert.True(child.WaitForExit(60000))
             Return output
         End Using
+    End Function
+End Module
+
+''' <summary>
+''' Catches what native code (the shell32 stand-in) prints on the process's standard output.
+''' </summary>
+Module NativeOutput
+    Private Declare Function dup Lib "libc" (fd As Integer) As Integer
+    Private Declare Function dup2 Lib "libc" (fd As Integer, target As Integer) As Integer
+    Private Declare Function close Lib "libc" (fd As Integer) As Integer
+
+    Function CaptureStandardOutput(action As Action) As String
+        Dim file = Path.GetTempFileName()
+        Dim saved = dup(1)
+        Using target As New FileStream(file, FileMode.Create)
+            dup2(target.SafeFileHandle.DangerousGetHandle().ToInt32(), 1)
+            Try
+                action()
+            Finally
+                dup2(saved, 1)
+                close(saved)
+            End Try
+        End Using
+        Return IO.File.ReadAllText(file)
     End Function
 End Module
