@@ -109,6 +109,11 @@ Module Harness
         Return Application.OpenForms.OfType(Of T)().Single()
     End Function
 
+    ''' <summary>The button of window named name, which may be Protected.</summary>
+    Function Button(window As Form, name As String) As Button
+        Return CType(window.Controls.Find(name, True).Single(), Button)
+    End Function
+
     ''' <summary>Presses Enter in a text box, as a user does.</summary>
     Sub PressEnter(box As TextBox)
         GetType(Control).GetMethod("OnKeyDown", Hidden).Invoke(box, {New KeyEventArgs(Keys.Enter)})

@@ -79,7 +79,7 @@ Public Class MainTests
     <InlineData("Button2", "关机吗？", "adb shell reboot -p")>
     Public Sub PowerButtonsAskAndSendOnlyOnYes(button As String, question As String, command As String)
         Dim window = Start()
-        Dim power = CType(window.Controls.Find(button, True).Single(), Button)
+        Dim power = Harness.Button(window, button)
         Assert.Equal({question}, Answer(DialogResult.No, Sub() power.PerformClick()))
         Assert.DoesNotContain(command, PhoneLog())
         Answer(DialogResult.Yes, Sub() power.PerformClick())
