@@ -14,8 +14,9 @@ fi
 dotnet build tests/tests.vbproj -v q -nologo
 gcc -shared -fPIC -o stubs/libshell32.so stubs/shell32.c
 out=tests/bin/Debug/net48
-# A HOME of their own keeps the tests' settings and Mono's dialog state apart from the user's.
+# A HOME of their own keeps the tests' settings, phones and files and Mono's dialog state apart.
 export PATH="$PWD/stubs:$PATH" LD_LIBRARY_PATH="$PWD/stubs" HOME="$(mktemp -d)"
+export TMPDIR="$HOME"
 xvfb-run -a mono "$out/xunit.console.exe" "$out/tests.exe" -parallel none | tee "$HOME/result"
 # End in the program ends the whole runner quietly: a run without its summary has failed.
 summary=$(grep -o 'Total: [0-9]*, Errors: [0-9]*, Failed: [0-9]*, Skipped: [0-9]*' "$HOME/result") || { echo "the test run ended early"; exit 1; }
