@@ -127,9 +127,10 @@ Module Harness
         Dim info As New ProcessStartInfo("mono", """" & Path.Combine(Application.StartupPath, "tests.exe") & """") With {
             .WorkingDirectory = folder, .UseShellExecute = False, .RedirectStandardOutput = True}
         Using child = Process.Start(info)
-            Dim output = child.StandardOutput.ReadToEnd()
-            Assert.True(child.WaitForExit(60000))
-            Return output
+            Dim ended = child.WaitForExit(30000)
+            If Not ended Then child.Kill()
+            Assert.True(ended, "part.exe did not end")
+            Return child.StandardOutput.ReadToEnd()
         End Using
     End Function
 End Module

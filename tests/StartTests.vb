@@ -18,10 +18,10 @@ Public Class StartTests
     End Sub
 
     <Theory>
-    <InlineData("files", "ADB组件缺失！")>
-    <InlineData("none", "未检测到设备！")>
-    <InlineData("two", "工具不支持多设备连接！")>
-    Public Sub StartRefusesAndEnds(trouble As String, message As String)
+    <InlineData("files", "ADB组件缺失！", Nothing)>
+    <InlineData("none", "未检测到设备！", "fastboot devices")>
+    <InlineData("two", "工具不支持多设备连接！", "adb devices")>
+    Public Sub StartRefusesAndEnds(trouble As String, message As String, lastSent As String)
         Dim folder = Environment.CurrentDirectory
         Select Case trouble
             Case "files"
@@ -33,6 +33,7 @@ Public Class StartTests
         End Select
         Dim output = StartChild(folder)
         Assert.StartsWith(message, output)
+        Assert.Equal(lastSent, PhoneLog().LastOrDefault())
         If trouble = "two" Then Assert.Contains("emulator-5554" & vbTab & "device", output)
     End Sub
 

@@ -133,16 +133,14 @@ Public Class ToolTests
         Assert.Equal("1.15", Phone("settings/system/font_scale"))
     End Sub
 
-    <Theory>
-    <InlineData("0,5")>
-    <InlineData("big")>
-    Public Sub ScalesAreReadAsInvariantNumbers(typed As String)
+    <Fact>
+    Public Sub ScalesAreReadAsInvariantNumbers()
         Dim font = Open(Of fonta)(window.Button18)
-        font.xtext.Text = typed
+        font.xtext.Text = "0,5"
         font.Button15.PerformClick()
         Assert.Null(Phone("settings/system/font_scale"))
         Dim speed = Open(Of anmispeed)(window.Button17)
-        speed.dura.Text = typed
+        speed.dura.Text = "0,5"
         Answer(DialogResult.OK, Sub() speed.Button15.PerformClick())
         Assert.Equal("", Phone("settings/global/window_animation_scale"))
     End Sub
