@@ -17,7 +17,8 @@ out=tests/bin/Debug/net48
 # A HOME of their own keeps the tests' settings, phones and files and Mono's dialog state apart.
 export PATH="$PWD/stubs:$PATH" LD_LIBRARY_PATH="$PWD/stubs" HOME="$(mktemp -d)"
 export TMPDIR="$HOME"
-xvfb-run -a mono "$out/xunit.console.exe" "$out/tests.exe" -parallel none | tee "$HOME/result"
+# A display number of its own, so that a run does not meet the previous run's Xvfb while it goes away.
+xvfb-run -a -n $((100 + $$ % 900)) mono "$out/xunit.console.exe" "$out/tests.exe" -parallel none | tee "$HOME/result"
 # End in the program ends the whole runner quietly: a run without its summary has failed.
 summary=$(grep -o 'Total: [0-9]*, Errors: [0-9]*, Failed: [0-9]*, Skipped: [0-9]*' "$HOME/result") || { echo "the test run ended early"; exit 1; }
 set -- $(echo "$summary" | tr -dc '0-9 ')
