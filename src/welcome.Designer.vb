@@ -32,7 +32,7 @@ Partial Class welcome
         Me.title.Name = "title"
         Me.title.Size = New System.Drawing.Size(384, 80)
         Me.title.TabIndex = 0
-        Me.title.Text = "搞机工具箱 v8.31 - 全安卓通用玩机神器"
+        Me.title.Text = "正在连接设备..."
         Me.title.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'welcome
