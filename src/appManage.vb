@@ -256,9 +256,10 @@ Public Class appManage
 
     Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
         If Not PkgValid() Then Exit Sub
-        ' pm path prints lines like "package:<path>"; the prefix and line breaks are stripped.
-        ' Empty output after stripping means the package was not found.
-        apkPath = Replace(Replace(runCmd.SC("adb shell pm path " & pkg.Text), "package:", ""), vbCrLf, "")
+        ' pm path prints a line "package:<path>" for each APK, base.apk first when the package is
+        ' split; the prefix is stripped and the first path kept. An empty first line means the
+        ' package was not found.
+        apkPath = Split(Replace(runCmd.SC("adb shell pm path " & pkg.Text), "package:", ""), vbCrLf)(0)
         If apkPath = "" Then
             MsgBox(pkg.Text & "不存在！请检查包名！", MsgBoxStyle.Critical, "提取失败")
             Exit Sub

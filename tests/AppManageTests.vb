@@ -38,6 +38,7 @@ Public Class AppManageTests
 
         Dim saved = Path.Combine(Application.StartupPath, "ApkExt", "com.android.chrome.apk")
         IO.File.Delete(saved)
+        SetPhone("storage/data/app/com.android.chrome/split_config.arm64_v8a.apk", "split APK")
         Assert.Equal("com.android.chrome 已保存到ApkExt目录下！", Click(Button(manage, "Button5")))
         Assert.Equal("placeholder APK of com.android.chrome" & vbLf, IO.File.ReadAllText(saved))
 
