@@ -1,6 +1,6 @@
 Module runCmd
 
-    Private Declare Function ShellExecute Lib "shell32.dll" Alias "ShellExecuteA" (ByVal hwnd As Long, ByVal lpOperation As String, ByVal lpFile As String, ByVal lpParameters As String, ByVal lpDirectory As String, ByVal nShowCmd As Long) As Long
+    Private Declare Function ShellExecute Lib "shell32.dll" Alias "ShellExecuteA" (ByVal hwnd As IntPtr, ByVal lpOperation As String, ByVal lpFile As String, ByVal lpParameters As String, ByVal lpDirectory As String, ByVal nShowCmd As Integer) As IntPtr
 
     Public Function SC(ByVal strCMD As String) As String
         Dim CmdRedirect As New Process
@@ -27,7 +27,8 @@ Module runCmd
     End Function
     Public Function JumpWeb(ByVal url As String)
         Dim result As Long
-        result = ShellExecute(0, "open", url, 1, 1, 0)
+        ' No parameters or directory; 1 shows the opened window normally.
+        result = ShellExecute(IntPtr.Zero, "open", url, "", "", 1)
     End Function
 
     Function GetPkg(ByVal pkg As Boolean)

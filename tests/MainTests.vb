@@ -59,7 +59,7 @@ Public Class MainTests
                 window.Button1.PerformClick()
                 window.Button4.PerformClick()
             End Sub)
-        Assert.Equal("open https://space.bilibili.com/100000001/video" & vbLf & "open https://evmevio.example" & vbLf, printed)
+        Assert.Equal("open https://space.bilibili.com/100000001/video show 1" & vbLf & "open https://evmevio.example show 1" & vbLf, printed)
     End Sub
 
     <Fact>
