@@ -53,7 +53,7 @@ Public Class appManage
         ' The -k flag keeps the app's data and cache. No message is shown when the output lacks
         ' "Success".
         If runCmd.SC("adb shell pm uninstall -k " & pkg.Text).Contains("Success") Then
-            MsgBox("卸载完成！", MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.YesNo, "提示")
+            MsgBox("卸载完成！", vbOKOnly, "提示")
         End If
     End Sub
 

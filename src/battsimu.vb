@@ -11,9 +11,9 @@ Public Class battsimu
 
     Private Sub CheckBox1_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox1.CheckedChanged
         If CheckBox1.Checked Then
-            ' Status 1 reports unknown and 2 reports charging, so unchecking leaves charging faked
-            ' instead of restoring the real state.
-            runCmd.SC("adb shell dumpsys battery set status 1")
+            ' Status 4 reports not charging and 2 reports charging, so unchecking leaves charging
+            ' faked instead of restoring the real state.
+            runCmd.SC("adb shell dumpsys battery set status 4")
         Else
             runCmd.SC("adb shell dumpsys battery set status 2")
         End If

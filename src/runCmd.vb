@@ -20,9 +20,8 @@ Module runCmd
         CmdRedirect.Close()
         If output.Contains("egg") Then
             MsgBox("wow")
-        Else
-            SC = output
         End If
+        SC = output
 
     End Function
     Public Function JumpWeb(ByVal url As String)

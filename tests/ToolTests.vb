@@ -67,7 +67,7 @@ Public Class ToolTests
         battery.Button1.PerformClick()
         battery.CheckBox1.Checked = True
         battery.CheckBox2.Checked = True
-        Assert.Equal({"15", "1", "1"}, {Phone("battery/level"), Phone("battery/status"), Phone("battery/wireless")})
+        Assert.Equal({"15", "4", "1"}, {Phone("battery/level"), Phone("battery/status"), Phone("battery/wireless")})
         battery.CheckBox1.Checked = False
         Assert.Equal("2", Phone("battery/status"))
         battery.Button15.PerformClick()
