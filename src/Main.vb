@@ -77,14 +77,14 @@ Public Class Main
             My.Settings.Save()
         End If
     End Sub
-    Private Sub Button6_Click(sender As Object, e As EventArgs) Handles terminal.Click
+    Private Sub terminal_Click(sender As Object, e As EventArgs) Handles terminal.Click
         cmd.Show()
     End Sub
     Private Sub Button8_Click(sender As Object, e As EventArgs)
         config.Show()
 
     End Sub
-    Private Sub Button7_Click(sender As Object, e As EventArgs) Handles pushSC.Click
+    Private Sub pushSC_Click(sender As Object, e As EventArgs) Handles pushSC.Click
         INTERFACETimer.Enabled = True
         INTERFACETimer.Interval = 1000
         iAT = iAT + 1
@@ -279,12 +279,12 @@ Public Class Main
         End If
     End Sub
 
-    Private Sub recent_Click_1(sender As Object, e As EventArgs) Handles recent.Click
+    Private Sub recent_Click(sender As Object, e As EventArgs) Handles recent.Click
         ' 187 is the Android app-switch key code.
         runCmd.SC("adb shell input keyevent 187")
     End Sub
 
-    Private Sub lock_Click_1(sender As Object, e As EventArgs) Handles lock.Click
+    Private Sub lock_Click(sender As Object, e As EventArgs) Handles lock.Click
         ' 26 is the power key code.
         runCmd.SC("adb shell input keyevent 26")
     End Sub

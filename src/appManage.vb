@@ -181,7 +181,7 @@ Public Class appManage
     ''' <summary>
     ''' Sets every box to match "all". Unchecking a single box afterwards does not uncheck "all".
     ''' </summary>
-    Private Sub CheckBox18_CheckedChanged(sender As Object, e As EventArgs) Handles all.CheckedChanged
+    Private Sub all_CheckedChanged(sender As Object, e As EventArgs) Handles all.CheckedChanged
         If all.Checked = True Then
             gsf.Checked = True
             yy.Checked = True

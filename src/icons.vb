@@ -9,7 +9,7 @@ Public Class icons
     ''' <summary>
     ''' Reads every check box at once, so one click applies the full state shown on the form.
     ''' </summary>
-    Private Sub Button7_Click_1(sender As Object, e As EventArgs) Handles Button7.Click
+    Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
         Dim haha, bat, ear, cast, mobile, clock, wlan, alarm, air, bt, loc As String
 
         If CheckButtonZEN.Checked = True Then
