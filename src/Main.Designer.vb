@@ -55,7 +55,7 @@ Partial Class Main
         Me.Label1 = New System.Windows.Forms.Label()
         Me.GroupBox10 = New System.Windows.Forms.GroupBox()
         Me.sysinfo = New System.Windows.Forms.TextBox()
-        Me.INTERFACETimer = New System.Windows.Forms.Timer(Me.components)
+        Me.screenshotTimer = New System.Windows.Forms.Timer(Me.components)
         Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog()
         Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
         GroupBox1 = New System.Windows.Forms.GroupBox()
@@ -782,9 +782,9 @@ Partial Class Main
         Me.sysinfo.Size = New System.Drawing.Size(256, 360)
         Me.sysinfo.TabIndex = 16
         '
-        'INTERFACETimer
+        'screenshotTimer
         '
-        Me.INTERFACETimer.Interval = 1000
+        Me.screenshotTimer.Interval = 1000
         '
         'OpenFileDialog1
         '
@@ -853,7 +853,7 @@ Partial Class Main
     Friend WithEvents Button17 As Button
     Friend WithEvents Button18 As Button
     Friend WithEvents Button19 As Button
-    Friend WithEvents INTERFACETimer As Timer
+    Friend WithEvents screenshotTimer As Timer
     Friend WithEvents OpenFileDialog1 As OpenFileDialog
     Friend WithEvents Button20 As Button
     Friend WithEvents toolSettings As Button

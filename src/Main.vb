@@ -1,7 +1,7 @@
 Imports System.IO
 Imports System.Threading
 Public Class Main
-    Dim iAT As Integer
+    Dim screenshotTicks As Integer
     Private Sub Main_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         n = 0
         welcome.Show()
@@ -23,8 +23,8 @@ Public Class Main
         If My.Settings.showInfo = True Then
             Dim sysinfoSp() As String
             Dim sysinfoI As Integer
-            Dim TempSC As String
-            Dim TempBatt As String
+            Dim battTemp As String
+            Dim battLevel As String
             ' Widening to 820 reveals the device info box at x 528, width 272, which the 519-wide
             ' client area hides.
             Width = 820
@@ -50,17 +50,17 @@ Public Class Main
             sysinfoSp = Split(runCmd.SC("adb shell dumpsys battery"), vbCrLf)
             For sysinfoI = 0 To UBound(sysinfoSp)
                 If InStr(1, sysinfoSp(sysinfoI), "level") <> 0 Then
-                    TempBatt = Replace(Replace(sysinfoSp(sysinfoI), "level:", ""), " ", "")
+                    battLevel = Replace(Replace(sysinfoSp(sysinfoI), "level:", ""), " ", "")
                 End If
                 If InStr(1, sysinfoSp(sysinfoI), "temperature") <> 0 Then
                     ' dumpsys reports temperature in tenths of a degree, so 312 becomes 31.2. A
                     ' non-numeric value throws here. Exit For stops the scan, so the level is only
                     ' picked up if its line comes before the temperature line.
-                    TempSC = Replace(Replace(sysinfoSp(sysinfoI), "temperature:", ""), " ", "") / 10
+                    battTemp = Replace(Replace(sysinfoSp(sysinfoI), "temperature:", ""), " ", "") / 10
                     Exit For
                 End If
             Next
-            sysinfo.SelectedText = "电池：" & TempBatt & "%  " & TempSC & "℃" & vbCrLf & vbCrLf
+            sysinfo.SelectedText = "电池：" & battLevel & "%  " & battTemp & "℃" & vbCrLf & vbCrLf
             ' The override line only appears when an override is set, so it is relabelled only
             ' then.
             sysinfo.SelectedText = Replace(Replace(runCmd.SC("adb shell wm size"), "Physical size:", "硬件分辨率："), "Override size:", "当前分辨率：") & vbCrLf
@@ -85,27 +85,26 @@ Public Class Main
 
     End Sub
     Private Sub pushSC_Click(sender As Object, e As EventArgs) Handles pushSC.Click
-        INTERFACETimer.Enabled = True
-        INTERFACETimer.Interval = 1000
-        iAT = iAT + 1
+        screenshotTimer.Enabled = True
+        screenshotTimer.Interval = 1000
         ' Each click restarts the count at 1. With the 1000 ms timer, ticks raise it to 2, 3, 4,
         ' so the pull runs about 3 s after the click and the delete at 6, about 5 s after.
-        iAT = 1
+        screenshotTicks = 1
         pushSC.Text = "截图中..."
         runCmd.SC("adb shell /system/bin/screencap -p /sdcard/screenshot.png")
     End Sub
-    Private Sub INTERFACETimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles INTERFACETimer.Tick
+    Private Sub screenshotTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles screenshotTimer.Tick
         Dim sPath As String = Application.StartupPath
         sPath = sPath & "\Screenshots"
-        iAT = iAT + 1
-        If iAT = 4 Then
+        screenshotTicks = screenshotTicks + 1
+        If screenshotTicks = 4 Then
             pushSC.Text = "推送..."
             ' The file is named by time to the second. The quotes keep paths with spaces intact.
             runCmd.SC("adb pull /sdcard/screenshot.png " & Chr(34) & sPath & "\" & Now.ToString("yyyy-MM-dd_HH-mm-ss") & ".png" & Chr(34))
         End If
-        If iAT = 6 Then
+        If screenshotTicks = 6 Then
             pushSC.Text = "删除..."
-            INTERFACETimer.Enabled = False
+            screenshotTimer.Enabled = False
             runCmd.SC("adb shell rm /sdcard/screenshot.png")
             pushSC.Text = "截屏推送"
         End If
@@ -135,26 +134,25 @@ Public Class Main
         Button3.Text = "安装中..."
         ' The button text is restored on every path, including a cancelled dialog.
         If OpenFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            Dim NoLooktheresult As String
+            Dim installResult As String
             If My.Settings.allowDowngrade = True Then
                 ' -r reinstalls over an existing app and -d permits a lower version code. Success
                 ' is judged only by "Success" in the output.
-                NoLooktheresult = runCmd.SC("adb install -r -d " & Chr(34) & System.IO.Path.GetFullPath(OpenFileDialog1.FileName) & Chr(34))
-                If NoLooktheresult.Contains("Success") Then
+                installResult = runCmd.SC("adb install -r -d " & Chr(34) & System.IO.Path.GetFullPath(OpenFileDialog1.FileName) & Chr(34))
+                If installResult.Contains("Success") Then
                     MsgBox(System.IO.Path.GetFileNameWithoutExtension(OpenFileDialog1.FileName) & " 安装完成！")
                     Button3.Text = "安装软件"
                 Else
-                    MsgBox(System.IO.Path.GetFileNameWithoutExtension(OpenFileDialog1.FileName) & "安装失败！" & vbCrLf & vbCrLf & NoLooktheresult, MsgBoxStyle.Critical, "错误")
+                    MsgBox(System.IO.Path.GetFileNameWithoutExtension(OpenFileDialog1.FileName) & "安装失败！" & vbCrLf & vbCrLf & installResult, MsgBoxStyle.Critical, "错误")
                     Button3.Text = "安装软件"
                 End If
             Else
-                Dim NoLookthessresult As String
-                NoLookthessresult = runCmd.SC("adb install " & Chr(34) & System.IO.Path.GetFullPath(OpenFileDialog1.FileName) & Chr(34))
-                If NoLookthessresult.Contains("Success") Then
+                installResult = runCmd.SC("adb install " & Chr(34) & System.IO.Path.GetFullPath(OpenFileDialog1.FileName) & Chr(34))
+                If installResult.Contains("Success") Then
                     MsgBox(System.IO.Path.GetFileNameWithoutExtension(OpenFileDialog1.FileName) & " 安装完成！")
                     Button3.Text = "安装软件"
                 Else
-                    MsgBox(System.IO.Path.GetFileNameWithoutExtension(OpenFileDialog1.FileName) & "安装失败！" & vbCrLf & vbCrLf & NoLookthessresult, MsgBoxStyle.Critical, "错误")
+                    MsgBox(System.IO.Path.GetFileNameWithoutExtension(OpenFileDialog1.FileName) & "安装失败！" & vbCrLf & vbCrLf & installResult, MsgBoxStyle.Critical, "错误")
                     Button3.Text = "安装软件"
                 End If
             End If
@@ -169,11 +167,11 @@ Public Class Main
         OpenFileDialog1.RestoreDirectory = False
         Button9.Text = "发送中..."
         If OpenFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            Dim xresults As String
+            Dim pushResult As String
             ' pushFilePath is joined straight to the file name, so it must end with "/". On
             ' failure no message is shown; only the button text is reset.
-            xresults = runCmd.SC("adb push " & Chr(34) & System.IO.Path.GetFullPath(OpenFileDialog1.FileName) & Chr(34) & " " & Chr(34) & My.Settings.pushFilePath & System.IO.Path.GetFileName(OpenFileDialog1.FileName) & Chr(34))
-            If xresults.Contains("pushed") Then
+            pushResult = runCmd.SC("adb push " & Chr(34) & System.IO.Path.GetFullPath(OpenFileDialog1.FileName) & Chr(34) & " " & Chr(34) & My.Settings.pushFilePath & System.IO.Path.GetFileName(OpenFileDialog1.FileName) & Chr(34))
+            If pushResult.Contains("pushed") Then
                 MsgBox(System.IO.Path.GetFileName(OpenFileDialog1.FileName) & " 传输完成！")
                 Button9.Text = "发送文件"
             Else
