@@ -25,12 +25,12 @@ Partial Class anmispeed
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(anmispeed))
         Me.reso = New System.Windows.Forms.Label()
         Me.xpixel = New System.Windows.Forms.GroupBox()
-        Me.dura = New System.Windows.Forms.TextBox()
+        Me.windowScale = New System.Windows.Forms.TextBox()
         Me.Button15 = New System.Windows.Forms.Button()
         Me.prom22 = New System.Windows.Forms.GroupBox()
-        Me.prom = New System.Windows.Forms.TextBox()
+        Me.animatorScale = New System.Windows.Forms.TextBox()
         Me.GroupBox2 = New System.Windows.Forms.GroupBox()
-        Me.scale = New System.Windows.Forms.TextBox()
+        Me.transitionScale = New System.Windows.Forms.TextBox()
         Me.xpixel.SuspendLayout()
         Me.prom22.SuspendLayout()
         Me.GroupBox2.SuspendLayout()
@@ -47,7 +47,7 @@ Partial Class anmispeed
         '
         'xpixel
         '
-        Me.xpixel.Controls.Add(Me.dura)
+        Me.xpixel.Controls.Add(Me.windowScale)
         Me.xpixel.Font = New System.Drawing.Font("微软雅黑", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
         Me.xpixel.Location = New System.Drawing.Point(8, 8)
         Me.xpixel.Name = "xpixel"
@@ -56,14 +56,14 @@ Partial Class anmispeed
         Me.xpixel.TabStop = False
         Me.xpixel.Text = "窗口"
         '
-        'dura
+        'windowScale
         '
-        Me.dura.Font = New System.Drawing.Font("微软雅黑", 10.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
-        Me.dura.Location = New System.Drawing.Point(8, 20)
-        Me.dura.Name = "dura"
-        Me.dura.Size = New System.Drawing.Size(56, 26)
-        Me.dura.TabIndex = 1
-        Me.dura.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.windowScale.Font = New System.Drawing.Font("微软雅黑", 10.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.windowScale.Location = New System.Drawing.Point(8, 20)
+        Me.windowScale.Name = "windowScale"
+        Me.windowScale.Size = New System.Drawing.Size(56, 26)
+        Me.windowScale.TabIndex = 1
+        Me.windowScale.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Button15
         '
@@ -88,7 +88,7 @@ Partial Class anmispeed
         '
         'prom22
         '
-        Me.prom22.Controls.Add(Me.prom)
+        Me.prom22.Controls.Add(Me.animatorScale)
         Me.prom22.Font = New System.Drawing.Font("微软雅黑", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
         Me.prom22.Location = New System.Drawing.Point(168, 8)
         Me.prom22.Name = "prom22"
@@ -97,18 +97,18 @@ Partial Class anmispeed
         Me.prom22.TabStop = False
         Me.prom22.Text = "程序"
         '
-        'prom
+        'animatorScale
         '
-        Me.prom.Font = New System.Drawing.Font("微软雅黑", 10.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
-        Me.prom.Location = New System.Drawing.Point(8, 20)
-        Me.prom.Name = "prom"
-        Me.prom.Size = New System.Drawing.Size(56, 26)
-        Me.prom.TabIndex = 1
-        Me.prom.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.animatorScale.Font = New System.Drawing.Font("微软雅黑", 10.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.animatorScale.Location = New System.Drawing.Point(8, 20)
+        Me.animatorScale.Name = "animatorScale"
+        Me.animatorScale.Size = New System.Drawing.Size(56, 26)
+        Me.animatorScale.TabIndex = 1
+        Me.animatorScale.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'GroupBox2
         '
-        Me.GroupBox2.Controls.Add(Me.scale)
+        Me.GroupBox2.Controls.Add(Me.transitionScale)
         Me.GroupBox2.Font = New System.Drawing.Font("微软雅黑", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
         Me.GroupBox2.Location = New System.Drawing.Point(88, 8)
         Me.GroupBox2.Name = "GroupBox2"
@@ -117,14 +117,14 @@ Partial Class anmispeed
         Me.GroupBox2.TabStop = False
         Me.GroupBox2.Text = "过渡"
         '
-        'scale
+        'transitionScale
         '
-        Me.scale.Font = New System.Drawing.Font("微软雅黑", 10.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
-        Me.scale.Location = New System.Drawing.Point(8, 20)
-        Me.scale.Name = "scale"
-        Me.scale.Size = New System.Drawing.Size(56, 26)
-        Me.scale.TabIndex = 1
-        Me.scale.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.transitionScale.Font = New System.Drawing.Font("微软雅黑", 10.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.transitionScale.Location = New System.Drawing.Point(8, 20)
+        Me.transitionScale.Name = "transitionScale"
+        Me.transitionScale.Size = New System.Drawing.Size(56, 26)
+        Me.transitionScale.TabIndex = 1
+        Me.transitionScale.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'anmispeed
         '
@@ -153,10 +153,10 @@ Partial Class anmispeed
     End Sub
     Friend WithEvents reso As System.Windows.Forms.Label
     Friend WithEvents xpixel As System.Windows.Forms.GroupBox
-    Friend WithEvents dura As System.Windows.Forms.TextBox
+    Friend WithEvents windowScale As System.Windows.Forms.TextBox
     Friend WithEvents Button15 As System.Windows.Forms.Button
     Friend WithEvents prom22 As System.Windows.Forms.GroupBox
-    Friend WithEvents prom As System.Windows.Forms.TextBox
+    Friend WithEvents animatorScale As System.Windows.Forms.TextBox
     Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
-    Friend WithEvents scale As System.Windows.Forms.TextBox
+    Friend WithEvents transitionScale As System.Windows.Forms.TextBox
 End Class

@@ -7,10 +7,9 @@ Public Class anmispeed
     End Sub
 
     Private Sub Button15_Click(sender As Object, e As EventArgs) Handles Button15.Click
-        ' The 窗口 box holds dura, 过渡 holds scale, and 程序 holds prom.
-        runCmd.SC("adb shell settings put global window_animation_scale " & CleanScale(dura.Text))
-        runCmd.SC("adb shell settings put global transition_animation_scale " & CleanScale(scale.Text))
-        runCmd.SC("adb shell settings put global animator_duration_scale " & CleanScale(prom.Text))
+        runCmd.SC("adb shell settings put global window_animation_scale " & CleanScale(windowScale.Text))
+        runCmd.SC("adb shell settings put global transition_animation_scale " & CleanScale(transitionScale.Text))
+        runCmd.SC("adb shell settings put global animator_duration_scale " & CleanScale(animatorScale.Text))
         MsgBox("操作完成！请关闭本功能重新进入，看右侧数值是否变化！", vbOKOnly, "完成")
     End Sub
 

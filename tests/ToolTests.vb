@@ -116,9 +116,9 @@ Public Class ToolTests
         SetPhone("settings/global/window_animation_scale", "1.0")
         Dim speed = Open(Of anmispeed)(window.Button17)
         Assert.Equal("窗口：1.0  过渡：null  程序：null", speed.reso.Text)
-        speed.dura.Text = "0.5"
-        speed.scale.Text = " 0.750 "
-        speed.prom.Text = "2"
+        speed.windowScale.Text = "0.5"
+        speed.transitionScale.Text = " 0.750 "
+        speed.animatorScale.Text = "2"
         Assert.Single(Answer(DialogResult.OK, Sub() speed.Button15.PerformClick()))
         Assert.Equal({"0.5", "0.75", "2"}, {Phone("settings/global/window_animation_scale"), Phone("settings/global/transition_animation_scale"), Phone("settings/global/animator_duration_scale")})
     End Sub
@@ -140,7 +140,7 @@ Public Class ToolTests
         font.Button15.PerformClick()
         Assert.Null(Phone("settings/system/font_scale"))
         Dim speed = Open(Of anmispeed)(window.Button17)
-        speed.dura.Text = "0,5"
+        speed.windowScale.Text = "0,5"
         Answer(DialogResult.OK, Sub() speed.Button15.PerformClick())
         Assert.Equal("", Phone("settings/global/window_animation_scale"))
     End Sub
