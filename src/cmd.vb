@@ -27,8 +27,8 @@ Public Class cmd
             If commandText.Text = "adb shell" Then
                 MsgBox("shell后的命令为空！", MsgBoxStyle.Critical, "错误")
             ElseIf commandText.Text.Contains("--user 0") Then
-                ' 7 is MsgBoxResult.No, so declining sends nothing and keeps the typed text.
-                If MsgBox("强烈不建议卸载系统自带软件！若无法开机则需要重新刷机！" + vbCrLf + "如果一定要卸载请点击是。作者不承担任何无法开机，资料丢失等责任！", MsgBoxStyle.YesNo, "提示") = 7 Then
+                ' Declining sends nothing and keeps the typed text.
+                If MsgBox("强烈不建议卸载系统自带软件！若无法开机则需要重新刷机！" + vbCrLf + "如果一定要卸载请点击是。作者不承担任何无法开机，资料丢失等责任！", MsgBoxStyle.YesNo, "提示") = MsgBoxResult.No Then
                 Else
                     If commandText.Text.StartsWith("adb") Or commandText.Text.StartsWith("fastboot") Then
                         resultArea.SelectedText = "[SED]:" + vbCrLf + commandText.Text + vbCrLf

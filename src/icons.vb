@@ -10,12 +10,12 @@ Public Class icons
     ''' Reads every check box at once, so one click applies the full state shown on the form.
     ''' </summary>
     Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
-        Dim haha, bat, ear, cast, mobile, clock, wlan, alarm, air, bt, loc As String
+        Dim volume, bat, ear, cast, mobile, clock, wlan, alarm, air, bt, loc As String
 
         If CheckButtonZEN.Checked = True Then
-            haha = "volume,"
+            volume = "volume,"
         Else
-            haha = ""
+            volume = ""
         End If
 
         If CheckButtonBAT.Checked = True Then
@@ -86,7 +86,7 @@ Public Class icons
         ' Every entry ends in a comma, and rotate and ime are always listed, so even with no box
         ' checked those two stay hidden. The whole value is replaced, so any icon left unchecked
         ' is shown again.
-        runCmd.SC("adb shell settings put secure icon_blacklist rotate,ime," & haha & bat & clock & mobile & wlan & alarm & ear & air & bt & loc & cast)
+        runCmd.SC("adb shell settings put secure icon_blacklist rotate,ime," & volume & bat & clock & mobile & wlan & alarm & ear & air & bt & loc & cast)
 
     End Sub
 

@@ -25,9 +25,8 @@ Module runCmd
 
     End Function
     Public Function JumpWeb(ByVal url As String)
-        Dim result As Long
         ' No parameters or directory; 1 shows the opened window normally.
-        result = ShellExecute(IntPtr.Zero, "open", url, "", "", 1)
+        ShellExecute(IntPtr.Zero, "open", url, "", "", 1)
     End Function
 
     Function GetPkg(ByVal pkg As Boolean)
@@ -36,7 +35,7 @@ Module runCmd
         Dim packname = Split(SC("adb shell dumpsys window | findstr mCurrentFocus"), "/")
         If pkg Then
             Try
-                GetPkg = Split(CType(packname(0), String), "u0 ")(1)
+                GetPkg = Split(packname(0), "u0 ")(1)
             Catch
                 GetPkg = "获取中..."
             End Try
